@@ -29,6 +29,10 @@ Implements System.Web.SessionState.IRequiresSessionState
             LoadDetails(e.CommandArgument)
         End If
     End Sub
+    Protected Sub grdPatients_PageIndexChanging(ByVal sender As Object, ByVal e As GridViewPageEventArgs) Handles grdPatients.PageIndexChanging
+        grdPatients.PageIndex = e.NewPageIndex
+        LoadPtDetails()
+    End Sub
     Private Sub LoadPtDetails()
         Dim tbl As DataTable
         Dim crit As Criteria
