@@ -66,7 +66,9 @@ Public Class PatientDetlsTests
         Assert.Equal({"01/02/2026 "}, Column(GridRows(Html, "grdvisit"), 0))
         Assert.Equal({"Booked"}, Column(GridRows(Html, "AppHistoryGrid"), 4))
         Assert.Empty(GridRows(Html, "grdPatients"))
-        Assert.Contains("id=""btnBack""", Html)
+        ' the Back button stands in AppContentDiv within UpdatePanel1, as the .aspx nests them
+        Dim BeforeBack As String = Html.Substring(Html.IndexOf("<div id=""UpdatePanel1"">")).Split({"id=""btnBack"""}, StringSplitOptions.None)(0)
+        Assert.Equal(2, Regex.Matches(BeforeBack, "<div").Count - Regex.Matches(BeforeBack, "</div>").Count)
     End Sub
 
     <Fact>
