@@ -1,5 +1,5 @@
 -- Sample data: 0501234567 is shared by four patients (a VIP, a VVIP, one with a follow-up due);
--- 0559876543 is one patient's, with visits and appointments.
+-- 0559876543 is one patient's, with visits and appointments; 0521112222 is shared by twelve (two pages of the list).
 INSERT INTO insurance_companies VALUES ('DAMAN', 'Daman National Health Insurance'), ('AXA', 'AXA Gulf');
 INSERT INTO doctors VALUES ('D01', 'Dr. Sara Haddad'), ('D02', 'Dr. Omar Nasser');
 INSERT INTO clinics VALUES ('GEN', 'General Practice'), ('CAR', 'Cardiology');
@@ -19,3 +19,5 @@ INSERT INTO appointments (ptno, ptd_datetime, serialno, doc_code, mhc_code, stat
     ('P2001', '2026-08-03 16:00', 7, 'D01', 'GEN', 'Visited', 'Fever'),
     ('P2001', '2026-11-24 10:30', 3, 'D02', 'CAR', 'Visited', 'Review of ECG'),
     ('P2001', '2026-12-01 09:00', 2, 'D02', 'CAR', 'Cancelled', 'Patient travelling');
+INSERT INTO patients (ptno, ptfullname, ptmobile, ptgender, ptnationality)
+    SELECT 'P30' || lpad(n::text, 2, '0'), 'Staff Member ' || n, '0521112222', 'Male', 'Emirati' FROM generate_series(1, 12) n;
