@@ -6,10 +6,11 @@ Module Site
 
     Public ReadOnly Root As String = Environment.GetEnvironmentVariable("SITE_ROOT")
     Public ReadOnly Client As New HttpClient()
+    Private ReadOnly WebConfig As XDocument = XDocument.Load(Path.Combine(Root, "web.config"))
 
     ''' <summary>The attribute Value of the web.config entry whose attribute Key is Name.</summary>
     Public Function Setting(ByVal Key As String, ByVal Name As String, ByVal Value As String) As String
-        Return XDocument.Load(Path.Combine(Root, "web.config")).Descendants("add").First(Function(Add) CStr(Add.Attribute(Key)) = Name).Attribute(Value).Value
+        Return WebConfig.Descendants("add").First(Function(Add) CStr(Add.Attribute(Key)) = Name).Attribute(Value).Value
     End Function
 
     ''' <summary>Runs SQL on the site's database (or on Database), with Values as the parameters @p0, @p1, ...</summary>
