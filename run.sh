@@ -48,6 +48,7 @@ http {
     server {
         listen 127.0.0.1:$WEB_PORT;
         root $ROOT/src;
+        location ~* ^/(App_Data|bin)/ { return 404; }
         location / {
             include /etc/nginx/fastcgi_params;
             fastcgi_param PATH_INFO "";

@@ -82,7 +82,8 @@ Public Class PatientDetlsTests
 
     <Fact>
     Public Sub UnreachableDatabaseIsLoggedAndLandsOnTheErrorForm()
-        Dim LogFile As String = Setting("key", "LogFile", "value").Replace("~", Root)
+        Dim LogPath As String = Setting("key", "LogFile", "value")
+        Dim LogFile As String = LogPath.Replace("~", Root)
         Dim LogLength As Integer = If(File.Exists(LogFile), File.ReadAllText(LogFile).Length, 0)
         SqlOn("postgres", "ALTER DATABASE cas ALLOW_CONNECTIONS false; SELECT pg_terminate_backend(pid) FROM pg_stat_activity WHERE datname = 'cas'")
         Try
@@ -90,6 +91,8 @@ Public Class PatientDetlsTests
             Assert.Equal("/ErrorForm.aspx", Response.RequestMessage.RequestUri.AbsolutePath)
             Assert.Contains(">Failed to Load Patient Details.</h1>", Response.Content.ReadAsStringAsync().Result)
             Assert.Contains("LoadPatientDetails:", File.ReadAllText(LogFile).Substring(LogLength))
+            ' the log, like the rest of App_Data, is not served
+            Assert.Equal(HttpStatusCode.NotFound, Client.GetAsync(Address(LogPath.Substring(2))).Result.StatusCode)
         Finally
             SqlOn("postgres", "ALTER DATABASE cas ALLOW_CONNECTIONS true")
             NpgsqlConnection.ClearAllPools()
