@@ -39,7 +39,6 @@ Implements System.Web.SessionState.IRequiresSessionState
         tbl = New DataTable()
         crit = New Criteria()
         Dim objPpay As PatientBLL = New PatientBLL()
-        Dim phoneno As String = Request("MobileNo")
         crit.Add("PtMobile", "=", Request("MobileNo").Trim, "AND")
         tbl = objPpay.RetrieveAsDt(crit, "", "")
         If tbl.Rows.Count = 1 Then
