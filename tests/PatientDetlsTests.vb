@@ -1,6 +1,6 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>The jobs of PatientDetls.aspx, run through the started site, then the rules they rest on.</summary>
+''' <summary>What PatientDetls.aspx does, run through the started site, then the rules it rests on.</summary>
 Public Class PatientDetlsTests
 
     Shared Sub New()
